@@ -1,0 +1,56 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents showhiddenfiles As Button
+    Friend WithEvents Label55 As Label
+    Friend WithEvents internetoptionsmissing As Button
+    Friend WithEvents Label56 As Label
+    Friend WithEvents wmp As Button
+    Friend WithEvents Label57 As Label
+    Friend WithEvents winsock As Button
+    Friend WithEvents Label58 As Label
+    Friend WithEvents ResetWindowsSecurity As Button
+    Friend WithEvents Label59 As Label
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Windows11 As TabPage
+    Friend WithEvents dism As Button
+    Friend WithEvents Label60 As Label
+    Friend WithEvents StartMenuDoesNTOpen As Button
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Revert As Button
+    Friend WithEvents Label38 As Label
+    Friend WithEvents DisableOnedrive As Button
+    Friend WithEvents ResetPCSettings As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Button8 As Button
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button12 As Button
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button17 As Button
+    Friend WithEvents Button18 As Button
+    Friend WithEvents Button19 As Button
+    Friend WithEvents Button20 As Button
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Button43 As Button
+    Friend WithEvents Button44 As Button
+    Friend WithEvents Button45 As Button
+    Friend WithEvents Button22 As Button
+    Friend WithEvents Button23 As Button
+    Friend WithEvents Button24 As Button
+    Friend WithEvents Button25 As Button
+    Friend WithEvents Button26 As Button
+    Friend WithEvents Button27 As Button
+    Friend WithEvents Button28 As Button
+    Friend WithEvents Button29 As Button
+    Friend WithEvents Button30 As Button
+    Friend WithEvents Button31 As Button
+    Friend WithEvents Button32 As Button
+End Class

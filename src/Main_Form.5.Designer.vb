@@ -1,0 +1,65 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button33 As Button
+    Friend WithEvents Button34 As Button
+    Friend WithEvents Button35 As Button
+    Friend WithEvents Button36 As Button
+    Friend WithEvents Button37 As Button
+    Friend WithEvents Button38 As Button
+    Friend WithEvents Button39 As Button
+    Friend WithEvents Button40 As Button
+    Friend WithEvents Button41 As Button
+    Friend WithEvents SystemFileChecker As ButtonExtended.CommandLink
+    Friend WithEvents CreateRestorePoint As ButtonExtended.CommandLink
+    Friend WithEvents os As Label
+    Friend WithEvents username As Label
+    Friend WithEvents SearchTroubleshoo As Button
+    Friend WithEvents WinUpdTro As Button
+    Friend WithEvents WerMgrorWerFault2 As Button
+    Friend WithEvents Button52 As Button
+    Friend WithEvents Wifidoesntwork As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Button53 As Button
+    Friend WithEvents WinUpdatesStuck As Button
+    Friend WithEvents Label46 As Label
+    Friend WithEvents LinkLabel9 As LinkLabel
+    Friend WithEvents LinkLabel8 As LinkLabel
+    Friend WithEvents LinkLabel7 As LinkLabel
+    Friend WithEvents Label19 As Label
+    Friend WithEvents LinkLabel5 As LinkLabel
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Evaluation As TabPage
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents processor_name As TextBox
+    Friend WithEvents Label49 As Label
+    Friend WithEvents processor_cores As TextBox
+    Friend WithEvents Label61 As Label
+    Friend WithEvents processor_Currentclockspeed As TextBox
+    Friend WithEvents Label62 As Label
+    Friend WithEvents processor_Maxclockspeed As TextBox
+    Friend WithEvents Label63 As Label
+    Friend WithEvents processor_Thread As TextBox
+    Friend WithEvents Label64 As Label
+    Friend WithEvents memory_totalram As TextBox
+    Friend WithEvents Label65 As Label
+    Friend WithEvents memory_Speed As TextBox
+    Friend WithEvents Label66 As Label
+    Friend WithEvents memory_availableRAM As TextBox
+    Friend WithEvents Label67 As Label
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents display_resolution As TextBox
+    Friend WithEvents Label68 As Label
+    Friend WithEvents processor_LogicalProcessors As TextBox
+    Friend WithEvents Label69 As Label
+    Friend WithEvents Display_Graphicscard As TextBox
+    Friend WithEvents Label70 As Label
+    Friend WithEvents Display_monitortype As TextBox
+    Friend WithEvents Label71 As Label
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents reregisterapps As ButtonExtended.CommandLink
+    Friend WithEvents ram As Label
+
+End Class

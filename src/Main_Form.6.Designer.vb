@@ -1,0 +1,54 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents bit1 As Windows.Forms.Label
+    Friend WithEvents processor As Windows.Forms.Label
+    Friend WithEvents CommandLink1 As ButtonExtended.CommandLink
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents MaxRefreshRate As System.Windows.Forms.TextBox
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Changelog As System.Windows.Forms.LinkLabel
+    Friend WithEvents WindowsStore As System.Windows.Forms.TabPage
+    Friend WithEvents SomethingHappened As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents TheApplicationsWasNotInstalled As System.Windows.Forms.Button
+    Friend WithEvents Button49 As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ClearStoreCache As System.Windows.Forms.Button
+    Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents MultipleEntriesFix2 As System.Windows.Forms.Button
+    Friend WithEvents MultipleEntriesFix1 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents QuickFixes As System.Windows.Forms.TabPage
+    Friend WithEvents ResetCatroot2Folder As System.Windows.Forms.Button
+    Friend WithEvents ResetGroupPolicy As System.Windows.Forms.Button
+    Friend WithEvents Button51 As System.Windows.Forms.Button
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents ResetNotepad As System.Windows.Forms.Button
+    Friend WithEvents Button50 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button56 As System.Windows.Forms.Button
+    Friend WithEvents Button57 As System.Windows.Forms.Button
+    Friend WithEvents Button58 As System.Windows.Forms.Button
+    Friend WithEvents Button59 As System.Windows.Forms.Button
+    Friend WithEvents Button60 As System.Windows.Forms.Button
+    Friend WithEvents ResetDataUsage As System.Windows.Forms.Button
+    Friend WithEvents Button61 As System.Windows.Forms.Button
+    Friend WithEvents ResetWMIRepository As System.Windows.Forms.Button
+    Friend WithEvents Button62 As System.Windows.Forms.Button
+    Friend WithEvents Button69 As System.Windows.Forms.Button
+    Friend WithEvents ResetTCPQF As System.Windows.Forms.Button
+    Friend WithEvents Button71 As System.Windows.Forms.Button
+    Friend WithEvents ResetDNSQF As System.Windows.Forms.Button
+    Friend WithEvents Button65 As System.Windows.Forms.Button
+    Friend WithEvents ResetStoreCache As System.Windows.Forms.Button
+    Friend WithEvents Button67 As System.Windows.Forms.Button
+    Friend WithEvents ResetWinsockQF As System.Windows.Forms.Button
+    Friend WithEvents Button63 As System.Windows.Forms.Button
+    Friend WithEvents ResetRBQF As System.Windows.Forms.Button
+End Class
