@@ -448,4 +448,40 @@ Partial Public Class Main_Form
         End Try
     End Sub
 
+    Public Sub ClassNotRegistred_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClassNotRegistred.Click
+        Try
+            ' Registers Explorer's frame again, whose missing registration gives "Class not
+            ' registered". /s keeps regsvr32 from showing its result dialog.
+            Shell("regsvr32 /s ExplorerFrame.dll", vbHide, True)
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Northwind Support!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub showhiddenfiles_Click(ByVal sender As Object, ByVal e As EventArgs) Handles showhiddenfiles.Click
+        On Error Resume Next
+        ' CheckedValue 1 makes Folder Options show the option again.
+        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Folder\Hidden\SHOWALL", True).SetValue("CheckedValue", 1, RegistryValueKind.DWord)
+        Balloon()
+    End Sub
+
+    Public Sub winsock_Click(ByVal sender As Object, ByVal e As EventArgs) Handles winsock.Click
+        Try
+            Shell("netsh winsock reset", vbHide, True)
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Northwind Support!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub internetoptionsmissing_Click(ByVal sender As Object, ByVal e As EventArgs) Handles internetoptionsmissing.Click
+        On Error Resume Next
+        ' The AdvancedTab policy hides the settings of the Advanced tab, for the user and for the
+        ' machine. False lets either value be missing.
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True).DeleteValue("AdvancedTab", False)
+        My.Computer.Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True).DeleteValue("AdvancedTab", False)
+        Balloon()
+    End Sub
+
 End Class

@@ -380,5 +380,117 @@ Partial Public Class Main_Form
             MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
         End Try
     End Sub
+    Public Sub ActionCenterAnd_Click(sender As Object, e As EventArgs) Handles ActionCenterAnd.Click
+        Try
+            ' Both services are stopped before the WMI repository is removed, and started again
+            ' after; WMI builds a new repository when it starts.
+            RunInCMD("net stop winmgmt", 0, True)
+            RunInCMD("net stop wscsvc", 0, True)
+            RunInCMD("rd /s /q ""%windir%\System32\wbem\Repository""", 0, True)
+            RunInCMD("net start wscsvc", 0, True)
+            RunInCMD("net start winmgmt", 0, True)
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub ResetWindowsSecurity_Click(sender As Object, e As EventArgs) Handles ResetWindowsSecurity.Click
+        Try
+            ' defltbase.inf holds the default security settings; cmd expands %windir%.
+            RunInCMD("secedit /configure /cfg %windir%\inf\defltbase.inf /db defltbase.sdb /verbose", 0, True)
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub recoveryimagecant_Click(sender As Object, e As EventArgs) Handles recoveryimagecant.Click
+        On Error Resume Next
+        ' Start 2 makes Volume Shadow Copy start automatically; it is started now as well.
+        Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\VSS", True).SetValue("Start", 2, RegistryValueKind.DWord)
+        Shell("net start vss", AppWinStyle.Hide, True)
+        Balloon()
+    End Sub
+
+    Public Sub wmp_Click(sender As Object, e As EventArgs) Handles wmp.Click
+        Try
+            Shell("regsvr32 /s jscript.dll", AppWinStyle.Hide, True)
+            Shell("regsvr32 /s vbscript.dll", AppWinStyle.Hide, True)
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub officedocsdonotopen_Click(sender As Object, e As EventArgs) Handles officedocsdonotopen.Click
+        Try
+            ' Grants read and execute on the Office folder to all app packages (S-1-15-2-1),
+            ' inherited by its subfolders and files.
+            RunInCMD("icacls ""%programfiles%\Microsoft Office 15"" /grant *S-1-15-2-1:(OI)(CI)RX", 0, True)
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub WindowsScriptHost_Click(sender As Object, e As EventArgs) Handles WindowsScriptHost.Click
+        On Error Resume Next
+        ' Without the Enabled value, Windows Script Host is enabled again.
+        Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows Script Host\Settings", True).DeleteValue("Enabled", False)
+        Balloon()
+    End Sub
+
+    Public Sub balloontips_Click(sender As Object, e As EventArgs) Handles balloontips.Click
+        On Error Resume Next
+        Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies", True).CreateSubKey("Explorer").DeleteValue("TaskbarNoNotification", False)
+        Balloon()
+    End Sub
+
+    Public Sub TaskbarJumplist_Click(sender As Object, e As EventArgs) Handles TaskbarJumplist.Click
+        Try
+            ' Windows builds both jumplist folders again, empty, when they are gone.
+            Dim recent As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Microsoft", "Windows", "Recent")
+            For Each jumplistFolder As String In {"AutomaticDestinations", "CustomDestinations"}
+                If Directory.Exists(Path.Combine(recent, jumplistFolder)) Then Directory.Delete(Path.Combine(recent, jumplistFolder), True)
+            Next
+            Balloon()
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Public Sub dism_Click(sender As Object, e As EventArgs) Handles dism.Click
+        ' The same DISM repair as the Welcome page's Repair Windows System Image.
+        CommandLink1_Click(sender, e)
+    End Sub
+    Public Sub IncomingConnections_Click(sender As Object, e As EventArgs) Handles IncomingConnections.Click
+        Try
+            Shell("cmd.exe /c %systemroot%\system32\msdt.exe -id NetworkDiagnosticsInbound", AppWinStyle.Hide, False) 'Launchs an msdt Diagnostic
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+    Public Sub NetworkAdapter_Click(sender As Object, e As EventArgs) Handles NetworkAdapter.Click
+        Try
+            Shell("cmd.exe /c %systemroot%\system32\msdt.exe -id NetworkDiagnosticsNetworkAdapter", AppWinStyle.Hide, False) 'Launchs an msdt Diagnostic
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+    Public Sub SystemMaintenence_Click(sender As Object, e As EventArgs) Handles SystemMaintenence.Click
+        Try
+            Shell("cmd.exe /c %systemroot%\system32\msdt.exe -id MaintenanceDiagnostic", AppWinStyle.Hide, False) 'Launchs an msdt Diagnostic
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+    Public Sub WMPDVD_Click(sender As Object, e As EventArgs) Handles WMPDVD.Click
+        Try
+            Shell("cmd.exe /c %systemroot%\system32\msdt.exe -id WindowsMediaPlayerDVDDiagnostic", AppWinStyle.Hide, False) 'Launchs an msdt Diagnostic
+        Catch ex As Exception
+            MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
+        End Try
+    End Sub
 
 End Class

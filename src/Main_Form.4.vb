@@ -83,6 +83,192 @@ Partial Public Class Main_Form
         Description.CauseText.Text = "1. Run the following CMD command: regsvr32 /s jscript.dll." + space + "2. Run the following CMD command: regsvr32 /s vbscript.dll."
     End Sub
 
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The Recycle Bin icon is missing from the Desktop, because it has been hidden through the registry."
+        Description.CauseText.Text = "1. Deletes the value ""{645FF040-5081-101B-9F08-00AA002F954E}"": HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\NonEnum" + Environment.NewLine + "2. Deletes the value ""{645FF040-5081-101B-9F08-00AA002F954E}"": HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\HideDesktopIcons\NewStartPanel" + Environment.NewLine + "3. Restarts File Explorer."
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Description.Show()
+        Description.DescriptionText.Text = "WerMgr.exe or WerFault.exe give an application error: the instruction at the referenced memory could not be read."
+        Description.CauseText.Text = "Fix 1: Starts Windows Memory Diagnostic (mdsched) to check the memory." + Environment.NewLine + "Fix 2: Sets the value ""Start"" to 4: HKLM\System\CurrentControlSet\Services\WerSvc"
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Description.Show()
+        Description.DescriptionText.Text = "File Explorer Options is missing from Control Panel, or has been disabled by an administrator or malware."
+        Description.CauseText.Text = "1. Deletes the value and the key ""DisallowCpl"" and the value ""NoFolderOptions"": HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer" + Environment.NewLine + "2. Deletes the value ""NoFolderOptions"": HKLM\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer" + Environment.NewLine + "3. Restarts File Explorer."
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The Recycle Bin icon does not change when the Recycle Bin is emptied or filled."
+        Description.CauseText.Text = "Sets the icons of the Recycle Bin: HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon" + Environment.NewLine + "(Default) and ""full"" to C:\Windows\System32\imageres.dll,-54" + Environment.NewLine + """empty"" to C:\Windows\System32\imageres.dll,-55"
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Description.Show()
+        Description.DescriptionText.Text = "File Explorer does not start when Windows starts, because another program has been set as the shell."
+        Description.CauseText.Text = "Sets the value ""Shell"" to ""explorer.exe"": HKLM\SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon"
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Description.Show()
+        Description.DescriptionText.Text = "File Explorer shows icons instead of thumbnails of pictures and videos."
+        Description.CauseText.Text = "Sets the value ""IconsOnly"" to 0: HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The Recycle Bin is corrupted and does not work properly."
+        Description.CauseText.Text = "After you confirm, deletes every item in the Recycle Bin: runs the CMD command ""rd /s /q <drive>\$RECYCLE.BIN"" for every drive."
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The CD or DVD drive is not recognised by Windows or other programs."
+        Description.CauseText.Text = "Deletes the values ""UpperFilters"" and ""LowerFilters"": HKLM\SYSTEM\CurrentControlSet\Control\Class\{4D36E965-E325-11CE-BFC1-08002BE10318}"
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        Description.Show()
+        Description.DescriptionText.Text = "File Explorer or Internet Explorer gives the error ""Class not registered""."
+        Description.CauseText.Text = "Runs the command: regsvr32 /s ExplorerFrame.dll"
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The ""Show hidden files, folders and drives"" option is not shown in Folder Options."
+        Description.CauseText.Text = "Sets the value ""CheckedValue"" to 1: HKLM\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Folder\Hidden\SHOWALL"
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        Description.Show()
+        Description.DescriptionText.Text = "You have difficulty connecting to the internet; the Winsock catalog may be corrupted."
+        Description.CauseText.Text = "Runs the command: netsh winsock reset"
+    End Sub
+
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The settings under the ""Advanced"" tab of the ""Internet Options"" dialog box are missing."
+        Description.CauseText.Text = "Deletes the value ""AdvancedTab"": HKCU\Software\Policies\Microsoft\Internet Explorer\Control Panel and HKLM\Software\Policies\Microsoft\Internet Explorer\Control Panel"
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Something is wrong with the Windows Firewall settings."
+        Description.CauseText.Text = "Resets the Windows Firewall configuration with the command: netsh advfirewall reset"
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Windows Update shows a long list of failed and installed updates."
+        Description.CauseText.Text = "1. net stop wuauserv" + Environment.NewLine + "2. net stop AeLookupSvc" + Environment.NewLine + "3. Deletes the file C:\Windows\SoftwareDistribution\DataStore\Logs\edb.log" + Environment.NewLine + "4. net start wuauserv" + Environment.NewLine + "5. net start AeLookupSvc"
+    End Sub
+
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Web sites do not open because their names are not resolved; the DNS resolver cache may hold wrong entries."
+        Description.CauseText.Text = "1. ipconfig /flushdns" + Environment.NewLine + "2. net stop dnscache" + Environment.NewLine + "3. net start dnscache"
+    End Sub
+
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
+        Description.Show()
+        Description.DescriptionText.Text = "You cannot connect to the internet because of a problem with the Internet Protocol (TCP/IP)."
+        Description.CauseText.Text = "Runs the command: netsh int ip reset"
+    End Sub
+
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Windows Defender does not work properly, or has been switched off through policies. This resets its settings to the defaults."
+        Description.CauseText.Text = "1. Registers again with regsvr32: wuaueng.dll, wucltui.dll, softpub.dll, wintrust.dll, initpki.dll, wups.dll, wuweb.dll, atl.dll and mssip32.dll" + Environment.NewLine + "2. Writes WinDef.reg beside FixWin and opens it, to delete the values ""DisableAntiSpyware"" and ""DisableAntiVirus"": HKLM\SOFTWARE\Policies\Microsoft\Windows Defender, and the ""Disable..."" values of its ""Real-Time Protection"" key"
+    End Sub
+
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Device Manager is not working properly and does not show any devices."
+        Description.CauseText.Text = "1. Runs the command: net start PlugPlay" + Environment.NewLine + "2. Sets the value ""Start"" to 2: HKLM\SYSTEM\CurrentControlSet\Services\PlugPlay"
+    End Sub
+
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
+        Description.Show()
+        Description.DescriptionText.Text = """System Restore has been disabled by your administrator. Please contact your system administrator."""
+        Description.CauseText.Text = "Deletes the values ""DisableConfig"" and ""DisableSR"": HKLM\SOFTWARE\Policies\Microsoft\Windows NT\SystemRestore"
+    End Sub
+
+    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Windows Search does not work properly. This resets it to the defaults."
+        Description.CauseText.Text = "1. net stop WSearch /Y" + Environment.NewLine + "2. Sets the value ""Start"" to 2: HKLM\SYSTEM\CurrentControlSet\Services\WSearch" + Environment.NewLine + "3. Sets the value ""SetupCompletedSuccessfully"" to 0: HKLM\SOFTWARE\Microsoft\Windows Search" + Environment.NewLine + "4. net start WSearch"
+    End Sub
+
+    Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Some viruses disable the MMC snap-ins, which stops Group Policy (gpedit.msc) and similar tools from running."
+        Description.CauseText.Text = "Deletes the key with its values and subkeys: HKCU\Software\Policies\Microsoft\MMC"
+    End Sub
+
+    Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
+        Description.Show()
+        Description.DescriptionText.Text = """Registry Editor has been disabled by your administrator."""
+        Description.CauseText.Text = "Deletes the value ""DisableRegistryTools"": HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\System"
+    End Sub
+
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
+        Description.Show()
+        Description.DescriptionText.Text = """Command Prompt has been disabled by your administrator"", and no cmd or batch file runs."
+        Description.CauseText.Text = "Deletes the value ""DisableCMD"": HKCU\Software\Policies\Microsoft\Windows\System"
+    End Sub
+
+    Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
+        Description.Show()
+        Description.DescriptionText.Text = """Task Manager has been disabled by your administrator"", or the Task Manager option is disabled."
+        Description.CauseText.Text = "Deletes the value ""DisableTaskMgr"": HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\System"
+    End Sub
+
+    Private Sub Button42_Click(sender As Object, e As EventArgs) Handles Button42.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The Start Menu doesn't open or doesn't work in Windows 11."
+        Description.CauseText.Text = "1. Writes C:\UWT\script1.ps1, which registers every installed app again:" + Environment.NewLine + "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}" + Environment.NewLine + "2. Writes C:\UWT\script.bat, which runs that script in PowerShell with administrator rights, and starts it."
+    End Sub
+
+    Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click
+        Description.Show()
+        Description.DescriptionText.Text = "OneDrive runs in the background and may sync a large amount of files. Disable it, or revert that."
+        Description.CauseText.Text = "Disable: Sets the value ""DisableFileSync"" to 1: HKLM\SOFTWARE\Policies\Microsoft\Windows\OneDrive" + Environment.NewLine + "Revert: Deletes that value."
+    End Sub
+
+    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles Button44.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The Settings app doesn't launch or exits with an error."
+        Description.CauseText.Text = "Registers the Settings app again with the command: powershell -ExecutionPolicy Unrestricted Add-AppxPackage -DisableDevelopmentMode -Register $Env:SystemRoot\ImmersiveControlPanel\AppxManifest.xml"
+    End Sub
+
+    Private Sub Button45_Click(sender As Object, e As EventArgs) Handles Button45.Click
+        Description.Show()
+        Description.DescriptionText.Text = "The Windows component store is corrupt."
+        Description.CauseText.Text = "Repairs it with the command: Dism /Online /Cleanup-Image /RestoreHealth"
+    End Sub
+
+    Private Sub Button47_Click(sender As Object, e As EventArgs) Handles Button47.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Windows Store apps don't open."
+        Description.CauseText.Text = "1. Writes C:\UWT\script1.ps1, which registers every installed app again:" + Environment.NewLine + "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}" + Environment.NewLine + "2. Writes C:\UWT\script.bat, which runs that script in PowerShell with administrator rights, and starts it."
+    End Sub
+
+    Private Sub Button48_Click(sender As Object, e As EventArgs) Handles Button48.Click
+        Description.Show()
+        Description.DescriptionText.Text = """The application wasn't installed"" from Windows Store, with error code 0x8024001e."
+        Description.CauseText.Text = "1. net stop wuauserv" + Environment.NewLine + "2. Renames C:\Windows\SoftwareDistribution to SoftwareDistribution.bck" + Environment.NewLine + "3. net start wuauserv"
+    End Sub
+
+    Private Sub Button49_Click(sender As Object, e As EventArgs) Handles Button49.Click
+        Description.Show()
+        Description.DescriptionText.Text = "Apps cannot be downloaded from the Store."
+        Description.CauseText.Text = "Clears and resets the Store cache with WSReset.exe."
+    End Sub
+
     Private Sub SearchTroubleshoo_Click(sender As Object, e As EventArgs) Handles SearchTroubleshoo.Click
         ' The command runs through cmd.exe /c so that %systemroot% is expanded. msdt -id opens the
         ' named troubleshooter.
@@ -209,6 +395,10 @@ Partial Public Class Main_Form
         Display_monitortype.Text = GetGraphicsCardName("Win32_DesktopMonitor", "Caption")
         MaxRefreshRate.Text = GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate")
     End Sub
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        CheckForUpdates()
+    End Sub
+
     Private Sub Button52_Click(sender As Object, e As EventArgs) Handles Button52.Click
         Description.Show()
         Description.DescriptionText.Text = "Upgrade to Windows 11 may mess up with some Wi-fi related drivers and system files. This fix will fix Wi-fi problems with Windows 10."
@@ -376,10 +566,9 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetRBQF_Click(sender As Object, e As EventArgs) Handles ResetRBQF.Click
-        ' PerformClick raises Click only when the target button can be selected, which requires it
-        ' and its parents to be visible and enabled. The quick-fix buttons below rely on this to
-        ' reuse the main buttons' handlers.
-        ResetRecycleBin.PerformClick()
+        ' The quick-fix buttons below call the main buttons' handlers directly: PerformClick would
+        ' do nothing, as the main buttons' pages are not shown with Quick Fixes.
+        ResetRecycleBin_Click(sender, e)
     End Sub
 
     Private Sub Button63_Click(sender As Object, e As EventArgs) Handles Button63.Click
@@ -387,7 +576,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetWinsockQF_Click(sender As Object, e As EventArgs) Handles ResetWinsockQF.Click
-        winsock.PerformClick()
+        winsock_Click(sender, e)
     End Sub
 
     Private Sub Button67_Click(sender As Object, e As EventArgs) Handles Button67.Click
@@ -395,7 +584,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetStoreCache_Click(sender As Object, e As EventArgs) Handles ResetStoreCache.Click
-        ClearStoreCache.PerformClick()
+        ClearStoreCache_Click(sender, e)
     End Sub
 
     Private Sub Button65_Click(sender As Object, e As EventArgs) Handles Button65.Click
@@ -403,11 +592,11 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetDNSQF_Click(sender As Object, e As EventArgs) Handles ResetDNSQF.Click
-        FixDNSResolverCache.PerformClick()
+        FixDNSResolverCache_Click(sender, e)
     End Sub
 
     Private Sub ResetTCPQF_Click(sender As Object, e As EventArgs) Handles ResetTCPQF.Click
-        ResetInternetProtocol.PerformClick()
+        ResetInternetProtocol_Click(sender, e)
     End Sub
 
     Private Sub Button71_Click(sender As Object, e As EventArgs) Handles Button71.Click
@@ -419,15 +608,15 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetDefenderQF_Click(sender As Object, e As EventArgs) Handles ResetDefenderQF.Click
-        RepairWindowsDefender.PerformClick()
+        RepairWindowsDefender_Click(sender, e)
     End Sub
 
     Private Sub Button74_Click(sender As Object, e As EventArgs) Handles Button74.Click
-        Button24.PerformClick()
+        Button24_Click(sender, e)
     End Sub
 
     Private Sub ResetFirewallQF_Click(sender As Object, e As EventArgs) Handles ResetFirewallQF.Click
-        ResetWindowsFirewall.PerformClick()
+        ResetWindowsFirewall_Click(sender, e)
     End Sub
 
     Private Sub Button72_Click(sender As Object, e As EventArgs) Handles Button72.Click
@@ -435,19 +624,19 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetSettingsQF_Click(sender As Object, e As EventArgs) Handles ResetSettingsQF.Click
-        ResetPCSettings.PerformClick()
+        ResetPCSettings_Click(sender, e)
     End Sub
 
     Private Sub Button68_Click(sender As Object, e As EventArgs) Handles Button68.Click
-        Button44.PerformClick()
+        Button44_Click(sender, e)
     End Sub
 
     Private Sub ResetWinUpdateQF_Click(sender As Object, e As EventArgs) Handles ResetWinUpdateQF.Click
-        ClearWindowsUpdateHistory.PerformClick()
+        ClearWindowsUpdateHistory_Click(sender, e)
     End Sub
 
     Private Sub Button64_Click(sender As Object, e As EventArgs) Handles Button64.Click
-        Button18.PerformClick()
+        Button18_Click(sender, e)
     End Sub
 
     Private Sub WindowsSandboxFailedToStart_Click(sender As Object, e As EventArgs) Handles WindowsSandboxFailedToStart.Click
