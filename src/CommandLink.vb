@@ -24,7 +24,7 @@ Namespace Global.ButtonExtended
         Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
             ButtonRenderer.DrawButton(pevent.Graphics, ClientRectangle, If(Enabled, PushButtonState.Normal, PushButtonState.Disabled))
             Dim textArea As Rectangle = Rectangle.Inflate(ClientRectangle, -10, -6)
-            Using titleFont As New Font(Font.FontFamily, Font.Size + 2.0!)
+            Using titleFont As New Font(Font.FontFamily, Font.Size + 1.0!)
                 Dim titleHeight As Integer = TextRenderer.MeasureText(pevent.Graphics, Text, titleFont, textArea.Size, TextFormatFlags.WordBreak).Height
                 TextRenderer.DrawText(pevent.Graphics, Text, titleFont, textArea, ForeColor, TextFormatFlags.Left Or TextFormatFlags.Top Or TextFormatFlags.WordBreak)
                 textArea = New Rectangle(textArea.X, textArea.Y + titleHeight + 2, textArea.Width, textArea.Height - titleHeight - 2)
