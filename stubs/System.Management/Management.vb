@@ -59,12 +59,6 @@ Namespace System.Management
             Me.objects = objects
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return objects.Count
-            End Get
-        End Property
-
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return objects.GetEnumerator()
         End Function
