@@ -51,6 +51,7 @@ Partial Public Class Main_Form
         ' OpenSubKey needs True here, because a read-only key cannot take SetValue. A String value
         ' is stored as REG_SZ.
         My.Computer.Registry.ClassesRoot.OpenSubKey("MIME\Database\Content Type\image/jpeg", True).SetValue("Extension", ".jpg")
+        Balloon()
     End Sub
 
     Private Sub Button83_Click(sender As Object, e As EventArgs) Handles Button83.Click
@@ -61,7 +62,6 @@ Partial Public Class Main_Form
             "In the following registry location:" & Environment.NewLine & Environment.NewLine &
             "HKEY_CLASSES_ROOT\MIME\Database\Content Type\image/jpeg" & Environment.NewLine & Environment.NewLine &
             "Set ""Extension"" key value to "".jpg""."
-        Balloon()
     End Sub
     Private Sub ResetVirtualMemoryOrPageFile_Click(sender As Object, e As EventArgs) Handles ResetVirtualMemoryOrPageFile.Click
         ' CreateSubKey opens the key for writing, or creates it if absent. The Integer 1 is stored

@@ -91,6 +91,7 @@ Public Class FixPageTests
                       "cd /d %windir%\System32" & Environment.NewLine & "for %%f in (*.dll) do regsvr32 /s %%f",
                       "net stop sppsvc", "tokens.dat", "tokens.bar", "cscript.exe %windir%\system32\slmgr.vbs /rilc", "WSReset.exe")
         Assert.Equal(batchFilesBefore, Directory.GetFiles(Path.GetTempPath(), "*.bat"))
+        Assert.Equal(4, Messages.Where(Function(m) m = Balloon).Count())
     End Sub
 
     <Fact>

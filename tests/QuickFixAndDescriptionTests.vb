@@ -45,6 +45,7 @@ Public Class QuickFixAndDescriptionTests
                         If questionMark Is form.Button12 Then Assert.Equal("Runs the command: netsh winsock reset", explanation.CauseText.Text)
                         explanation.Close()
                     Next
+                    Assert.Empty(Messages)
                 End Sub)
         Next
     End Sub
