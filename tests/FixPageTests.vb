@@ -49,7 +49,10 @@ Public Class FixPageTests
     Public Sub InternetAndConnectivityFixes()
         SetValue(HKCU, "Software\Policies\Microsoft\Internet Explorer\Control Panel", "AdvancedTab", 1)
         SetValue(HKLM, "Software\Policies\Microsoft\Internet Explorer\Control Panel", "AdvancedTab", 1)
+        Const UpdateLog As String = "C:\Windows\SoftwareDistribution\DataStore\Logs\edb.log"
+        File.WriteAllText(UpdateLog, "log")
         AsUser(Sub(form) form.Side_Internet_LinkClicked(Nothing, Nothing), Sub(form) ClickEveryFix(form.InternetConnectivity))
+        Assert.False(File.Exists(UpdateLog))
         Assert.Null(ValueOf(HKCU, "Software\Policies\Microsoft\Internet Explorer\Control Panel", "AdvancedTab"))
         Assert.Null(ValueOf(HKLM, "Software\Policies\Microsoft\Internet Explorer\Control Panel", "AdvancedTab"))
         AssertStarted("cmd.exe /k DISM /online /enable-feature /featurename:TelnetClient", "netsh winsock reset", "netsh advfirewall reset",
