@@ -106,7 +106,7 @@ Partial Public Class Main_Form
             Dim updater_fix As String = My.Computer.FileSystem.ReadAllText("C:\fw.txt")
             If updater_fix = My.Application.Info.Version.ToString Then
                 MsgBox("You're already on up-to-date version!", MsgBoxStyle.Information)
-            Else
+            ElseIf updater_fix <> "" Then
                 If MsgBox("FixWin " + My.Computer.FileSystem.ReadAllText("C:\fw.txt") + " is available for download!" + System.Environment.NewLine + System.Environment.NewLine + "Do you want to update?", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Process.Start("http://www.fixhelp.example/fixwin-download")
                 End If
@@ -161,7 +161,7 @@ Partial Public Class Main_Form
         ' entry as the largest. For example, 1920x1200 beats 1920x1080, which beats 1680x1050.
         ' With no rows the result is Nothing.
         Dim btResult = result.OrderBy(Function(vidSetting) vidSetting("HorizontalResolution")).ThenBy(Function(vidSetting) vidSetting("VerticalResolution")).ThenBy(Function(vidSetting) vidSetting("NumberOfColors")).LastOrDefault()
-        MsgBox(btResult)
+        MsgBox(btResult?.ToString())
         Return btResult
     End Function
 

@@ -40,7 +40,7 @@ Partial Public Class Main_Form
     End Sub
 
     Public Sub TheApplicationsWasNotInstalled_Click(sender As Object, e As EventArgs) Handles TheApplicationsWasNotInstalled.Click
-        Shell("net stop wuauserv") 'Windows Update Service
+        Shell("net stop wuauserv", AppWinStyle.MinimizedFocus, True) 'Windows Update Service
         ' ren fails if SoftwareDistribution.bck already exists from an earlier run, and then the
         ' folder keeps its name.
         RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", 0, True)
@@ -48,27 +48,31 @@ Partial Public Class Main_Form
         Balloon()
     End Sub
 
+    ''' <summary>
+    ''' Where SomethingHappened_Click writes its scripts: the user's own local application data,
+    ''' which other users cannot change before the elevated script runs.
+    ''' </summary>
+    Public Shared ReadOnly ScriptFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "UWT")
+
     Public Sub SomethingHappened_Click(sender As Object, e As EventArgs) Handles SomethingHappened.Click, reregisterapps.Click, StartMenuDoesNTOpen.Click
         Try
             ' The batch starts one PowerShell that relaunches another elevated through -Verb
             ' RunAs, so the script runs with administrator rights after a consent prompt. Bypass
             ' lets the unsigned script file run under any execution policy.
             Dim Line0 As String = "@ECHO OFF" + Environment.NewLine +
-                         "PowerShell.exe -NoProfile -Command ""& {Start-Process PowerShell.exe -ArgumentList '-NoProfile -ExecutionPolicy Bypass -File """"C:\UWT\Script1.ps1""""' -Verb RunAs}"""
+                         "PowerShell.exe -NoProfile -Command ""& {Start-Process PowerShell.exe -ArgumentList '-NoProfile -ExecutionPolicy Bypass -File """"" + Path.Combine(ScriptFolder, "script1.ps1") + """""' -Verb RunAs}"""
             ' The script registers each installed package's manifest again for the current user.
             ' $($_.InstallLocation) is a subexpression, so the folder path is expanded inside the
             ' quoted string.
             Dim Line1 As String = "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}"
             ' CreateDirectory does nothing when the folder already exists.
-            My.Computer.FileSystem.CreateDirectory("C:\UWT")
+            My.Computer.FileSystem.CreateDirectory(ScriptFolder)
             ' Passing False for append overwrites any script left by an earlier click.
-            My.Computer.FileSystem.WriteAllText("C:\UWT\script.bat", Line0, False)
-            ' The batch calls Script1.ps1 while this writes script1.ps1; Windows file names ignore
-            ' case, so both name the same file.
-            My.Computer.FileSystem.WriteAllText("C:\UWT\script1.ps1", Line1, False)
+            My.Computer.FileSystem.WriteAllText(Path.Combine(ScriptFolder, "script.bat"), Line0, False)
+            My.Computer.FileSystem.WriteAllText(Path.Combine(ScriptFolder, "script1.ps1"), Line1, False)
             ' Process.Start returns as soon as the batch starts, so no balloon is shown here and
             ' the app registration is still running when this handler ends.
-            System.Diagnostics.Process.Start("C:\UWT\Script.bat")
+            System.Diagnostics.Process.Start(Path.Combine(ScriptFolder, "script.bat"))
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

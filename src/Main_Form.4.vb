@@ -230,7 +230,7 @@ Partial Public Class Main_Form
     Private Sub Button42_Click(sender As Object, e As EventArgs) Handles Button42.Click
         Description.Show()
         Description.DescriptionText.Text = "The Start Menu doesn't open or doesn't work in Windows 11."
-        Description.CauseText.Text = "1. Writes C:\UWT\script1.ps1, which registers every installed app again:" + Environment.NewLine + "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}" + Environment.NewLine + "2. Writes C:\UWT\script.bat, which runs that script in PowerShell with administrator rights, and starts it."
+        Description.CauseText.Text = "1. Writes script1.ps1 in %LOCALAPPDATA%\UWT, which registers every installed app again:" + Environment.NewLine + "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}" + Environment.NewLine + "2. Writes script.bat there, which runs that script in PowerShell with administrator rights, and starts it."
     End Sub
 
     Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click
@@ -254,7 +254,7 @@ Partial Public Class Main_Form
     Private Sub Button47_Click(sender As Object, e As EventArgs) Handles Button47.Click
         Description.Show()
         Description.DescriptionText.Text = "Windows Store apps don't open."
-        Description.CauseText.Text = "1. Writes C:\UWT\script1.ps1, which registers every installed app again:" + Environment.NewLine + "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}" + Environment.NewLine + "2. Writes C:\UWT\script.bat, which runs that script in PowerShell with administrator rights, and starts it."
+        Description.CauseText.Text = "1. Writes script1.ps1 in %LOCALAPPDATA%\UWT, which registers every installed app again:" + Environment.NewLine + "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}" + Environment.NewLine + "2. Writes script.bat there, which runs that script in PowerShell with administrator rights, and starts it."
     End Sub
 
     Private Sub Button48_Click(sender As Object, e As EventArgs) Handles Button48.Click
@@ -308,7 +308,7 @@ Partial Public Class Main_Form
         Dim wudirectory = String.Concat(Environment.GetFolderPath(Environment.SpecialFolder.Windows), "\SoftwareDistribution")
         ' takeown and icacls give administrators ownership and full control so the delete is not
         ' refused by the folder's permissions. The && runs icacls only if takeown succeeded.
-        Shell("cmd.exe /c takeown /f " & """" & wudirectory & """" & " &&icacls " & """" & wudirectory & """" & " /grant administrators :F", AppWinStyle.Hide, True)
+        Shell("cmd.exe /c takeown /f " & """" & wudirectory & """" & " &&icacls " & """" & wudirectory & """" & " /grant administrators:F", AppWinStyle.Hide, True)
         ' DeleteAllContents removes the whole tree. A missing folder or a locked file raises an
         ' error here, which On Error Resume Next skips.
         My.Computer.FileSystem.DeleteDirectory("C:\Windows\SoftwareDistribution", FileIO.DeleteDirectoryOption.DeleteAllContents)
@@ -355,9 +355,10 @@ Partial Public Class Main_Form
     End Sub
     ''' <summary>
     ''' Runs a WMI query over every instance of the class named by w32. It returns the first
-    ''' non-empty value of the property named by data. For classes with several instances, such as
-    ''' Win32_PhysicalMemory, only that one instance is read. If there are no instances, or a
-    ''' ManagementException is shown to the user, the result is an empty string.
+    ''' non-empty value of the property named by data; a property with no value counts as empty.
+    ''' For classes with several instances, such as Win32_PhysicalMemory, only that one instance
+    ''' is read. If there are no instances, or a ManagementException is shown to the user, the
+    ''' result is an empty string.
     ''' </summary>
     Function GetGraphicsCardName(w32 As String, data As String) As String
         Dim r As String = String.Empty
@@ -365,7 +366,7 @@ Partial Public Class Main_Form
         Try
             Dim oMs As New ManagementObjectSearcher("SELECT * FROM " & w32)
             For Each oObject As ManagementObject In oMs.Get()
-                r = oObject.GetPropertyValue(data).ToString()
+                r = Convert.ToString(oObject.GetPropertyValue(data))
                 If Not String.IsNullOrEmpty(r) Then Exit For
             Next
         Catch ex As ManagementException
@@ -374,26 +375,36 @@ Partial Public Class Main_Form
 
         Return r
     End Function
+    ''' <summary>
+    ''' Sets the control's text on the thread that created the form, as the worker thread may not
+    ''' touch the form's controls itself. Invoke waits until the text is set.
+    ''' </summary>
+    Private Sub ShowOnFormThread(target As Control, text As String)
+        Invoke(Sub() target.Text = text)
+    End Sub
     Private Sub BackgroundWorker3_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker3.DoWork
-        processor_name.Text = GetGraphicsCardName("Win32_Processor", "Name")
-        processor_cores.Text = GetGraphicsCardName("Win32_Processor", "NumberOfCores")
+        ' A figure that fails is skipped, so the rest are still filled.
+        On Error Resume Next
+        ShowOnFormThread(processor_name, GetGraphicsCardName("Win32_Processor", "Name"))
+        ShowOnFormThread(processor_cores, GetGraphicsCardName("Win32_Processor", "NumberOfCores"))
         ' CurrentClockSpeed is in MHz. The string is converted to Double for the division, so
         ' "3600" / 1000 gives "3.6 GHz". An empty result cannot be converted and makes the
-        ' division throw.
-        processor_Currentclockspeed.Text = (GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz"
-        processor_Maxclockspeed.Text = (GetGraphicsCardName("Win32_Processor", "MaxClockSpeed") / 1000) & " " & "GHz"
-        processor_Thread.Text = GetGraphicsCardName("Win32_Processor", "ThreadCount")
-        processor_LogicalProcessors.Text = GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors")
-        ' Capacity is in bytes, and 1048576 is 1024 * 1024 bytes per MB. For example, 8589934592 /
-        ' 1048576 = 8192 MB.
-        memory_totalram.Text = (GetGraphicsCardName("Win32_PhysicalMemory", "Capacity") / 1048576) & " " & "MB"
-        memory_Speed.Text = GetGraphicsCardName("Win32_PhysicalMemory", "Speed") & " " & "MHz"
+        ' division throw, and that figure is skipped.
+        ShowOnFormThread(processor_Currentclockspeed, (GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz")
+        ShowOnFormThread(processor_Maxclockspeed, (GetGraphicsCardName("Win32_Processor", "MaxClockSpeed") / 1000) & " " & "GHz")
+        ShowOnFormThread(processor_Thread, GetGraphicsCardName("Win32_Processor", "ThreadCount"))
+        ShowOnFormThread(processor_LogicalProcessors, GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors"))
+        ' Capacity is in bytes for each memory module, so the modules' capacities are added up.
+        ' 1048576 is 1024 * 1024 bytes per MB. For example, two modules of 8589934592 bytes give
+        ' 16384 MB.
+        ShowOnFormThread(memory_totalram, (New ManagementObjectSearcher("SELECT * FROM Win32_PhysicalMemory").Get().Cast(Of ManagementObject)().Sum(Function(m) CDbl(m("Capacity"))) / 1048576) & " " & "MB")
+        ShowOnFormThread(memory_Speed, GetGraphicsCardName("Win32_PhysicalMemory", "Speed") & " " & "MHz")
         ' AvailablePhysicalMemory is in bytes and is rounded to whole MB. For example, 4294967296
         ' bytes shows as 4096 MB.
-        memory_availableRAM.Text = Math.Round((My.Computer.Info.AvailablePhysicalMemory / 1048576), 0) & " " & "MB"
-        Display_Graphicscard.Text = GetGraphicsCardName("Win32_DisplayControllerConfiguration", "Caption")
-        Display_monitortype.Text = GetGraphicsCardName("Win32_DesktopMonitor", "Caption")
-        MaxRefreshRate.Text = GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate")
+        ShowOnFormThread(memory_availableRAM, Math.Round((My.Computer.Info.AvailablePhysicalMemory / 1048576), 0) & " " & "MB")
+        ShowOnFormThread(Display_Graphicscard, GetGraphicsCardName("Win32_DisplayControllerConfiguration", "Caption"))
+        ShowOnFormThread(Display_monitortype, GetGraphicsCardName("Win32_DesktopMonitor", "Caption"))
+        ShowOnFormThread(MaxRefreshRate, GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate"))
     End Sub
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         CheckForUpdates()
@@ -561,8 +572,9 @@ Partial Public Class Main_Form
         ' Both gradient stops are the same color, so the fill is uniform.
         Dim beginColor As Color = ColorTranslator.FromHtml("#e8eff5")
         Dim endColor As Color = ColorTranslator.FromHtml("#e8eff5")
-        Dim linGrBrush As New Drawing2D.LinearGradientBrush(ClientRectangle, beginColor, endColor, LinearGradientMode.ForwardDiagonal)
-        e.Graphics.FillRectangle(linGrBrush, ClientRectangle)
+        Using linGrBrush As New Drawing2D.LinearGradientBrush(ClientRectangle, beginColor, endColor, LinearGradientMode.ForwardDiagonal)
+            e.Graphics.FillRectangle(linGrBrush, ClientRectangle)
+        End Using
     End Sub
 
     Private Sub ResetRBQF_Click(sender As Object, e As EventArgs) Handles ResetRBQF.Click

@@ -50,7 +50,9 @@ Partial Public Class Main_Form
     Private Sub WindowsSavingJPGsDownloadedAsJFIFs_Click(sender As Object, e As EventArgs) Handles WindowsSavingJPGsDownloadedAsJFIFs.Click
         ' OpenSubKey needs True here, because a read-only key cannot take SetValue. A String value
         ' is stored as REG_SZ.
-        My.Computer.Registry.ClassesRoot.OpenSubKey("MIME\Database\Content Type\image/jpeg", True).SetValue("Extension", ".jpg")
+        Using jpeg As Microsoft.Win32.RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("MIME\Database\Content Type\image/jpeg", True)
+            jpeg.SetValue("Extension", ".jpg")
+        End Using
         Balloon()
     End Sub
 
@@ -66,7 +68,9 @@ Partial Public Class Main_Form
     Private Sub ResetVirtualMemoryOrPageFile_Click(sender As Object, e As EventArgs) Handles ResetVirtualMemoryOrPageFile.Click
         ' CreateSubKey opens the key for writing, or creates it if absent. The Integer 1 is stored
         ' as a DWORD, and it takes effect only at the next shutdown.
-        My.Computer.Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management").SetValue("ClearPageFileAtShutdown", 1)
+        Using memoryManagement As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management")
+            memoryManagement.SetValue("ClearPageFileAtShutdown", 1)
+        End Using
         ' Reached only if the registry write did not throw.
         Balloon()
     End Sub

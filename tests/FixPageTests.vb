@@ -67,7 +67,7 @@ Public Class FixPageTests
         AsUser(Sub(form) form.Side_ModernUI_LinkClicked(Nothing, Nothing),
             Sub(form)
                 ClickEveryFix(form.Windows11)
-                Assert.True(File.Exists("C:\UWT\script1.ps1"))
+                Assert.True(File.Exists(Path.Combine(Scripts, "script1.ps1")))
             End Sub)
         Assert.Equal(1, ValueOf(HKLM, "SYSTEM\CurrentControlSet\Control\Power", "EnergyEstimationEnabled"))
         Assert.Equal(0, ValueOf(HKLM, "SOFTWARE\Microsoft\WindowsUpdate\UX", "IsConvergedUpdateStackEnabled"))
@@ -87,7 +87,19 @@ Public Class FixPageTests
     Public Sub SystemFixesSecondPageRunsItsBatchFilesAndDeletesThem()
         SetValue(Registry.ClassesRoot, "MIME\Database\Content Type\image/jpeg", "Extension", ".jfif")
         Dim batchFilesBefore As String() = Directory.GetFiles(Path.GetTempPath(), "*.bat")
-        AsUser(Sub(form) form.Side_ModernUI_LinkClicked(Nothing, Nothing), Sub(form) ClickEveryFix(form.WindowsStore))
+        ' Here net takes a second, as stopping a busy service does.
+        Dim slow As String = Directory.CreateDirectory(Path.Combine(Scratch, "slow")).FullName
+        File.WriteAllText(Path.Combine(slow, "net"), "#!/bin/sh" & vbLf & "sleep 1" & vbLf & "echo ""net $*"" >> ""$FIXWIN_STUB_LOG""" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(slow, "net")).WaitForExit()
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", slow & ":" & searchPath)
+        Try
+            AsUser(Sub(form) form.Side_ModernUI_LinkClicked(Nothing, Nothing), Sub(form) ClickEveryFix(form.WindowsStore))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+        End Try
+        ' The update service is stopped before its folder is renamed.
+        Assert.InRange(Programs().IndexOf("net stop wuauserv"), 0, Programs().IndexOf("ren C:\Windows\SoftwareDistribution"))
         Assert.Equal(".jpg", ValueOf(Registry.ClassesRoot, "MIME\Database\Content Type\image/jpeg", "Extension"))
         Assert.Equal(1, ValueOf(HKLM, "SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "ClearPageFileAtShutdown"))
         AssertStarted("sfc /scannow", "DEL /F /S /Q /A %LocalAppData%\Microsoft\Windows\Explorer\thumbcache_*.db",

@@ -10,6 +10,8 @@ Public Module Host
 
     Public ReadOnly Scratch As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "scratch")
     Public ReadOnly ProgramsLog As String = Path.Combine(Scratch, "programs.log")
+    ''' <summary>The user's own folder where the store apps' re-registration writes its scripts.</summary>
+    Public ReadOnly Scripts As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "UWT")
     Public ReadOnly Balloon As String = "You have successfully applied this fix! A reboot may be required to see changes."
 
     ''' <summary>The texts of the message boxes shown, answered Yes (or OK) by the tests.</summary>

@@ -67,6 +67,33 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TheFormsOwnWmiLookUpsAndWorkerFillTheFigures()
+        Dim figures As New Dictionary(Of String, String)
+        ' As on Windows under a debugger, a control touched from another thread throws.
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            AsUser(Sub(form) form.Side_SystemTools_LinkClicked(Nothing, Nothing),
+                Sub(form)
+                    ' The stand-in's refresh rate is empty, as WMI gives it for a basic display adapter.
+                    Assert.Equal("", form.GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate"))
+                    Assert.Equal(CUInt(Screen.PrimaryScreen.Bounds.Width), form.GetMaximumResolution()("HorizontalResolution"))
+                    ' With their page shown the fields have their windows, which the check guards.
+                    form.TabControlFixWin.SelectedTab = form.Evaluation
+                    form.processor_name.Text = "" : form.memory_totalram.Text = ""
+                    form.BackgroundWorker3.RunWorkerAsync()
+                    Assert.True(Eventually(Function() Not form.BackgroundWorker3.IsBusy))
+                    For Each field As TextBox In {form.processor_name, form.memory_totalram}
+                        figures(field.Name) = field.Text
+                    Next
+                End Sub)
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = False
+        End Try
+        Assert.Equal(File.ReadAllLines("/proc/cpuinfo").First(Function(l) l.StartsWith("model name")).Split(":"c)(1).Trim(), figures("processor_name"))
+        Assert.Equal(Val(File.ReadAllLines("/proc/meminfo").First(Function(l) l.StartsWith("MemTotal:")).Substring(9)) / 1024 & " MB", figures("memory_totalram"))
+    End Sub
+
+    <Fact>
     Public Sub EachSideLinkShowsOnlyItsOwnPagesInBold()
         Dim expected As New Dictionary(Of String, String()) From {
             {"Side_Welcome", {"Welcome"}}, {"Side_FileExplorer", {"FileExplorer"}}, {"Side_Internet", {"InternetConnectivity"}},
@@ -104,12 +131,10 @@ Public Class StartTests
             Sub(form)
                 form.SomethingHappened_Click(Nothing, Nothing)
                 form.RepairWindowsDefender_Click(Nothing, Nothing)
-                Assert.True(File.Exists("C:\UWT\script1.ps1"))
+                Assert.True(File.Exists(Path.Combine(Scripts, "script1.ps1")))
                 Assert.True(File.Exists(winDef))
             End Sub)
-        Assert.False(File.Exists("C:\UWT\script.bat"))
-        Assert.False(File.Exists("C:\UWT\script1.ps1"))
-        Assert.False(Directory.Exists("C:\UWT"))
+        Assert.False(Directory.Exists(Scripts))
         Assert.False(File.Exists(winDef))
     End Sub
 

@@ -10,8 +10,8 @@ Public Class WelcomeTests
                 Next
                 Assert.True(Eventually(Function() Programs().Contains("sfc /scannow") AndAlso Programs().Contains("cmd.exe /k Dism /Online /Cleanup-Image /RestoreHealth")), Programs())
                 Assert.Contains("SystemPropertiesProtection", Programs())
-                Assert.Contains("-File """"C:\UWT\Script1.ps1""""", File.ReadAllText("C:\UWT\script.bat"))
-                Assert.StartsWith("Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register", File.ReadAllText("C:\UWT\script1.ps1"))
+                Assert.Contains("-File """"" & Path.Combine(Scripts, "script1.ps1") & """""", File.ReadAllText(Path.Combine(Scripts, "script.bat")))
+                Assert.StartsWith("Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register", File.ReadAllText(Path.Combine(Scripts, "script1.ps1")))
             End Sub)
         Assert.Contains("The scan has started. It will take few minutes to complete. Until then you can continue using FixWin", Messages)
     End Sub
