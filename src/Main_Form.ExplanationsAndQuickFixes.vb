@@ -432,11 +432,11 @@ Partial Public Class Main_Form
 
     ''' <summary>
     ''' The "cmd.exe /c" prefix lets shell built-ins such as ren, rd and start work, and it expands
-    ''' %variables%, which Shell alone does not. Callers pass 0 for Hide and 1 for NormalFocus.
-    ''' ShouldStop is Shell's Wait argument: True blocks the form until cmd exits.
+    ''' %variables%, which Shell alone does not. Wait is Shell's own: True blocks the form until
+    ''' cmd exits.
     ''' </summary>
-    Private Sub RunInCMD(Command As String, AppWinStyle As Integer, ShouldStop As Boolean)
-        Shell("cmd.exe /c " + Command, AppWinStyle, ShouldStop)
+    Private Sub RunInCMD(Command As String, Style As AppWinStyle, Wait As Boolean)
+        Shell("cmd.exe /c " + Command, Style, Wait)
     End Sub
 
     Private Sub MultipleEntriesFix1_Click(sender As Object, e As EventArgs) Handles MultipleEntriesFix1.Click
@@ -463,9 +463,9 @@ Partial Public Class Main_Form
     Private Sub ResetGroupPolicy_Click(sender As Object, e As EventArgs) Handles ResetGroupPolicy.Click
         ' Both policy folders are removed, each with a wait, before gpupdate runs, so /force
         ' reapplies policy without the removed local settings.
-        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicyUsers""", 1, True)
-        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicy""", 1, True)
-        RunInCMD("gpupdate /force", 1, True)
+        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicyUsers""", AppWinStyle.NormalFocus, True)
+        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicy""", AppWinStyle.NormalFocus, True)
+        RunInCMD("gpupdate /force", AppWinStyle.NormalFocus, True)
         Balloon()
     End Sub
 
@@ -481,11 +481,11 @@ Partial Public Class Main_Form
 
     Private Sub ResetCatroot2Folder_Click(sender As Object, e As EventArgs) Handles ResetCatroot2Folder.Click
         ' cryptsvc is stopped first and waited for, so the rename is not blocked by the service.
-        RunInCMD("net stop cryptsvc", 1, True)
+        RunInCMD("net stop cryptsvc", AppWinStyle.NormalFocus, True)
         ' The old folder is kept as oldcatroot2 rather than deleted. If oldcatroot2 already
         ' exists, ren fails and Catroot2 stays as it is.
-        RunInCMD("ren %systemroot%\System32\Catroot2 oldcatroot2", 1, True)
-        RunInCMD("net start cryptsvc", 1, True)
+        RunInCMD("ren %systemroot%\System32\Catroot2 oldcatroot2", AppWinStyle.NormalFocus, True)
+        RunInCMD("net start cryptsvc", AppWinStyle.NormalFocus, True)
         Balloon()
     End Sub
 #End Region
@@ -545,9 +545,9 @@ Partial Public Class Main_Form
 
     Private Sub ResetDataUsage_Click(sender As Object, e As EventArgs) Handles ResetDataUsage.Click
         ' takeown on the folder comes before the rename, which would otherwise be refused.
-        RunInCMD("takeown /F C:\Windows\System32\sru", 0, True)
+        RunInCMD("takeown /F C:\Windows\System32\sru", AppWinStyle.Hide, True)
         ' If sru.old already exists, ren fails and sru is left as it is.
-        RunInCMD("ren C:\Windows\System32\sru sru.old", 0, True)
+        RunInCMD("ren C:\Windows\System32\sru sru.old", AppWinStyle.Hide, True)
         Balloon()
     End Sub
 #End Region
@@ -555,7 +555,7 @@ Partial Public Class Main_Form
 #Region "Reset the WMI Repository in Windows 10"
     Private Sub ResetWMIRepository_Click(sender As Object, e As EventArgs) Handles ResetWMIRepository.Click
         ' The wait keeps Balloon from showing until winmgmt has returned.
-        RunInCMD("winmgmt /resetrepository", 0, True)
+        RunInCMD("winmgmt /resetrepository", AppWinStyle.Hide, True)
         Balloon()
     End Sub
 
@@ -705,7 +705,7 @@ Partial Public Class Main_Form
         ' RunInCMD adds its own "cmd.exe /c", so this runs a nested cmd. The rename runs only
         ' after net stop has exited. If SoftwareDistribution.bck already exists, ren fails and the
         ' folder stays in place.
-        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", 0, True)
+        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", AppWinStyle.Hide, True)
         ' This start is not waited for, so Balloon can appear before wuauserv is running again.
         Shell("net start wuauserv", AppWinStyle.MinimizedFocus)
         Balloon()

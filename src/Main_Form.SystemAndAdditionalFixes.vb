@@ -43,7 +43,7 @@ Partial Public Class Main_Form
         Shell("net stop wuauserv", AppWinStyle.MinimizedFocus, True) 'Windows Update Service
         ' ren fails if SoftwareDistribution.bck already exists from an earlier run, and then the
         ' folder keeps its name.
-        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", 0, True)
+        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", AppWinStyle.Hide, True)
         Shell("net start wuauserv") 'Windows Update Service
         Balloon()
     End Sub
@@ -388,11 +388,11 @@ Partial Public Class Main_Form
         Try
             ' Both services are stopped before the WMI repository is removed, and started again
             ' after; WMI builds a new repository when it starts.
-            RunInCMD("net stop winmgmt", 0, True)
-            RunInCMD("net stop wscsvc", 0, True)
-            RunInCMD("rd /s /q ""%windir%\System32\wbem\Repository""", 0, True)
-            RunInCMD("net start wscsvc", 0, True)
-            RunInCMD("net start winmgmt", 0, True)
+            RunInCMD("net stop winmgmt", AppWinStyle.Hide, True)
+            RunInCMD("net stop wscsvc", AppWinStyle.Hide, True)
+            RunInCMD("rd /s /q ""%windir%\System32\wbem\Repository""", AppWinStyle.Hide, True)
+            RunInCMD("net start wscsvc", AppWinStyle.Hide, True)
+            RunInCMD("net start winmgmt", AppWinStyle.Hide, True)
             Balloon()
         Catch ex As Exception
             MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
@@ -402,7 +402,7 @@ Partial Public Class Main_Form
     Public Sub ResetWindowsSecurity_Click(sender As Object, e As EventArgs) Handles ResetWindowsSecurity.Click
         Try
             ' defltbase.inf holds the default security settings; cmd expands %windir%.
-            RunInCMD("secedit /configure /cfg %windir%\inf\defltbase.inf /db defltbase.sdb /verbose", 0, True)
+            RunInCMD("secedit /configure /cfg %windir%\inf\defltbase.inf /db defltbase.sdb /verbose", AppWinStyle.Hide, True)
             Balloon()
         Catch ex As Exception
             MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
@@ -431,7 +431,7 @@ Partial Public Class Main_Form
         Try
             ' Grants read and execute on the Office folder to all app packages (S-1-15-2-1),
             ' inherited by its subfolders and files.
-            RunInCMD("icacls ""%programfiles%\Microsoft Office 15"" /grant *S-1-15-2-1:(OI)(CI)RX", 0, True)
+            RunInCMD("icacls ""%programfiles%\Microsoft Office 15"" /grant *S-1-15-2-1:(OI)(CI)RX", AppWinStyle.Hide, True)
             Balloon()
         Catch ex As Exception
             MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Sample Software!", MsgBoxStyle.Critical)
