@@ -15,18 +15,18 @@ Public Class ComputerHardwareInfo
     End Sub
 
     Private Sub Worker_DoWork(sender As Object, e As DoWorkEventArgs) Handles Worker.DoWork
-        Dim wmi As New EvaluationKind()
+        Dim wmi As New WmiQuery()
         e.Result = New OperationCompletedEventArgs With {
-            .ProcessorName = wmi.GetGraphicsCardName("Win32_Processor", "Name"),
-            .ProcessorCores = wmi.GetGraphicsCardName("Win32_Processor", "NumberOfCores"),
-            .ProcessorCurrentClockSpeed = wmi.GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed"),
-            .ProcessorMaxClockSpeed = wmi.GetGraphicsCardName("Win32_Processor", "MaxClockSpeed"),
-            .ProcessorThread = wmi.GetGraphicsCardName("Win32_Processor", "ThreadCount"),
-            .ProcessorNumberOfLog = wmi.GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors"),
-            .SpeedOfRAM = wmi.GetGraphicsCardName("Win32_PhysicalMemory", "Speed"),
-            .MAXREFRATE = wmi.GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate"),
-            .MonitorType = wmi.GetGraphicsCardName("Win32_DesktopMonitor", "Caption"),
-            .GraphicsCard1 = wmi.GetGraphicsCardName("Win32_DisplayControllerConfiguration", "Caption")}
+            .ProcessorName = wmi.GetWmiValue("Win32_Processor", "Name"),
+            .ProcessorCores = wmi.GetWmiValue("Win32_Processor", "NumberOfCores"),
+            .ProcessorCurrentClockSpeed = wmi.GetWmiValue("Win32_Processor", "CurrentClockSpeed"),
+            .ProcessorMaxClockSpeed = wmi.GetWmiValue("Win32_Processor", "MaxClockSpeed"),
+            .ProcessorThread = wmi.GetWmiValue("Win32_Processor", "ThreadCount"),
+            .ProcessorNumberOfLog = wmi.GetWmiValue("Win32_Processor", "NumberOfLogicalProcessors"),
+            .SpeedOfRAM = wmi.GetWmiValue("Win32_PhysicalMemory", "Speed"),
+            .MAXREFRATE = wmi.GetWmiValue("Win32_VideoController", "MaxRefreshRate"),
+            .MonitorType = wmi.GetWmiValue("Win32_DesktopMonitor", "Caption"),
+            .GraphicsCard1 = wmi.GetWmiValue("Win32_DisplayControllerConfiguration", "Caption")}
     End Sub
 
     Private Sub Worker_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted

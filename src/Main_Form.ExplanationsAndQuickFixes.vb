@@ -339,8 +339,8 @@ Partial Public Class Main_Form
 
     Private Sub LinkLabel10_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
 
-        Dim getcurrentSpeed As EvaluationKind = New EvaluationKind()
-        processor_Currentclockspeed.Text = (getcurrentSpeed.GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz"
+        Dim getcurrentSpeed As WmiQuery = New WmiQuery()
+        processor_Currentclockspeed.Text = (getcurrentSpeed.GetWmiValue("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz"
         memory_availableRAM.Text = Math.Round((My.Computer.Info.AvailablePhysicalMemory / 1048576), 0) & " " & "MB"
 
     End Sub
@@ -354,19 +354,19 @@ Partial Public Class Main_Form
         Exit Sub
     End Sub
     ''' <summary>
-    ''' Runs a WMI query over every instance of the class named by w32. It returns the first
-    ''' non-empty value of the property named by data; a property with no value counts as empty.
-    ''' For classes with several instances, such as Win32_PhysicalMemory, only that one instance
-    ''' is read. If there are no instances, or a ManagementException is shown to the user, the
-    ''' result is an empty string.
+    ''' Runs a WMI query over every instance of the class named by wmiClass. It returns the first
+    ''' non-empty value of the property named by propertyName; a property with no value counts as
+    ''' empty. For classes with several instances, such as Win32_PhysicalMemory, only that one
+    ''' instance is read. If there are no instances, or a ManagementException is shown to the
+    ''' user, the result is an empty string.
     ''' </summary>
-    Function GetGraphicsCardName(w32 As String, data As String) As String
+    Function GetWmiValue(wmiClass As String, propertyName As String) As String
         Dim r As String = String.Empty
 
         Try
-            Dim oMs As New ManagementObjectSearcher("SELECT * FROM " & w32)
+            Dim oMs As New ManagementObjectSearcher("SELECT * FROM " & wmiClass)
             For Each oObject As ManagementObject In oMs.Get()
-                r = Convert.ToString(oObject.GetPropertyValue(data))
+                r = Convert.ToString(oObject.GetPropertyValue(propertyName))
                 If Not String.IsNullOrEmpty(r) Then Exit For
             Next
         Catch ex As ManagementException
@@ -385,26 +385,26 @@ Partial Public Class Main_Form
     Private Sub BackgroundWorker3_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker3.DoWork
         ' A figure that fails is skipped, so the rest are still filled.
         On Error Resume Next
-        ShowOnFormThread(processor_name, GetGraphicsCardName("Win32_Processor", "Name"))
-        ShowOnFormThread(processor_cores, GetGraphicsCardName("Win32_Processor", "NumberOfCores"))
+        ShowOnFormThread(processor_name, GetWmiValue("Win32_Processor", "Name"))
+        ShowOnFormThread(processor_cores, GetWmiValue("Win32_Processor", "NumberOfCores"))
         ' CurrentClockSpeed is in MHz. The string is converted to Double for the division, so
         ' "3600" / 1000 gives "3.6 GHz". An empty result cannot be converted and makes the
         ' division throw, and that figure is skipped.
-        ShowOnFormThread(processor_Currentclockspeed, (GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz")
-        ShowOnFormThread(processor_Maxclockspeed, (GetGraphicsCardName("Win32_Processor", "MaxClockSpeed") / 1000) & " " & "GHz")
-        ShowOnFormThread(processor_Thread, GetGraphicsCardName("Win32_Processor", "ThreadCount"))
-        ShowOnFormThread(processor_LogicalProcessors, GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors"))
+        ShowOnFormThread(processor_Currentclockspeed, (GetWmiValue("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz")
+        ShowOnFormThread(processor_Maxclockspeed, (GetWmiValue("Win32_Processor", "MaxClockSpeed") / 1000) & " " & "GHz")
+        ShowOnFormThread(processor_Thread, GetWmiValue("Win32_Processor", "ThreadCount"))
+        ShowOnFormThread(processor_LogicalProcessors, GetWmiValue("Win32_Processor", "NumberOfLogicalProcessors"))
         ' Capacity is in bytes for each memory module, so the modules' capacities are added up.
         ' 1048576 is 1024 * 1024 bytes per MB. For example, two modules of 8589934592 bytes give
         ' 16384 MB.
         ShowOnFormThread(memory_totalram, (New ManagementObjectSearcher("SELECT * FROM Win32_PhysicalMemory").Get().Cast(Of ManagementObject)().Sum(Function(m) CDbl(m("Capacity"))) / 1048576) & " " & "MB")
-        ShowOnFormThread(memory_Speed, GetGraphicsCardName("Win32_PhysicalMemory", "Speed") & " " & "MHz")
+        ShowOnFormThread(memory_Speed, GetWmiValue("Win32_PhysicalMemory", "Speed") & " " & "MHz")
         ' AvailablePhysicalMemory is in bytes and is rounded to whole MB. For example, 4294967296
         ' bytes shows as 4096 MB.
         ShowOnFormThread(memory_availableRAM, Math.Round((My.Computer.Info.AvailablePhysicalMemory / 1048576), 0) & " " & "MB")
-        ShowOnFormThread(Display_Graphicscard, GetGraphicsCardName("Win32_DisplayControllerConfiguration", "Caption"))
-        ShowOnFormThread(Display_monitortype, GetGraphicsCardName("Win32_DesktopMonitor", "Caption"))
-        ShowOnFormThread(MaxRefreshRate, GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate"))
+        ShowOnFormThread(Display_Graphicscard, GetWmiValue("Win32_DisplayControllerConfiguration", "Caption"))
+        ShowOnFormThread(Display_monitortype, GetWmiValue("Win32_DesktopMonitor", "Caption"))
+        ShowOnFormThread(MaxRefreshRate, GetWmiValue("Win32_VideoController", "MaxRefreshRate"))
     End Sub
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         CheckForUpdates()

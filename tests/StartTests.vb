@@ -75,7 +75,7 @@ Public Class StartTests
             AsUser(Sub(form) form.Side_SystemTools_LinkClicked(Nothing, Nothing),
                 Sub(form)
                     ' The stand-in's refresh rate is empty, as WMI gives it for a basic display adapter.
-                    Assert.Equal("", form.GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate"))
+                    Assert.Equal("", form.GetWmiValue("Win32_VideoController", "MaxRefreshRate"))
                     Assert.Equal(CUInt(Screen.PrimaryScreen.Bounds.Width), form.GetMaximumResolution()("HorizontalResolution"))
                     ' With their page shown the fields have their windows, which the check guards.
                     form.TabControlFixWin.SelectedTab = form.Evaluation
