@@ -22,11 +22,11 @@ Public Class ComputerHardwareInfo
             .ProcessorCurrentClockSpeed = wmi.GetWmiValue("Win32_Processor", "CurrentClockSpeed"),
             .ProcessorMaxClockSpeed = wmi.GetWmiValue("Win32_Processor", "MaxClockSpeed"),
             .ProcessorThread = wmi.GetWmiValue("Win32_Processor", "ThreadCount"),
-            .ProcessorNumberOfLog = wmi.GetWmiValue("Win32_Processor", "NumberOfLogicalProcessors"),
+            .ProcessorLogicalProcessors = wmi.GetWmiValue("Win32_Processor", "NumberOfLogicalProcessors"),
             .SpeedOfRAM = wmi.GetWmiValue("Win32_PhysicalMemory", "Speed"),
-            .MAXREFRATE = wmi.GetWmiValue("Win32_VideoController", "MaxRefreshRate"),
+            .MaxRefreshRate = wmi.GetWmiValue("Win32_VideoController", "MaxRefreshRate"),
             .MonitorType = wmi.GetWmiValue("Win32_DesktopMonitor", "Caption"),
-            .GraphicsCard1 = wmi.GetWmiValue("Win32_DisplayControllerConfiguration", "Caption")}
+            .GraphicsCard = wmi.GetWmiValue("Win32_DisplayControllerConfiguration", "Caption")}
     End Sub
 
     Private Sub Worker_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
@@ -42,11 +42,11 @@ Public Class ComputerHardwareInfo
         Public Property ProcessorCurrentClockSpeed As String
         Public Property ProcessorMaxClockSpeed As String
         Public Property ProcessorThread As String
-        Public Property ProcessorNumberOfLog As String
+        Public Property ProcessorLogicalProcessors As String
         Public Property SpeedOfRAM As String
-        Public Property MAXREFRATE As String
+        Public Property MaxRefreshRate As String
         Public Property MonitorType As String
-        Public Property GraphicsCard1 As String
+        Public Property GraphicsCard As String
     End Class
 
 End Class

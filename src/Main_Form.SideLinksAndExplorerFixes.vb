@@ -219,14 +219,14 @@ Partial Public Class Main_Form
         processor_Currentclockspeed.Text = Math.Round((CDbl(e.ProcessorCurrentClockSpeed) / 1000.0), 1) & " Ghz"
         processor_Maxclockspeed.Text = Math.Round((CDbl(e.ProcessorMaxClockSpeed) / 1000.0), 1) & " Ghz"
         processor_Thread.Text = e.ProcessorThread
-        processor_LogicalProcessors.Text = e.ProcessorNumberOfLog
+        processor_LogicalProcessors.Text = e.ProcessorLogicalProcessors
         ' Same MiB conversion as in Main_Form_Load.
         memory_totalram.Text = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1048576.0, 0) & " MB"
         memory_availableRAM.Text = Math.Round(My.Computer.Info.AvailablePhysicalMemory / 1048576.0, 0) & " MB"
         memory_Speed.Text = e.SpeedOfRAM & " MHz"
-        MaxRefreshRate.Text = e.MAXREFRATE
+        MaxRefreshRate.Text = e.MaxRefreshRate
         Display_monitortype.Text = e.MonitorType
-        Display_Graphicscard.Text = e.GraphicsCard1
+        Display_Graphicscard.Text = e.GraphicsCard
     End Sub
 
     ''' <summary>
