@@ -731,10 +731,10 @@ Partial Public Class Main_Form
     Private Sub BatteryRemainingTime_Click(sender As Object, e As EventArgs) Handles BatteryRemainingTime.Click
         ' Control is opened writable so that CreateSubKey can create Power if it is missing. If
         ' Power exists, it is opened.
-        Dim Location As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True).CreateSubKey("Power")
-        Location.SetValue("EnergyEstimationEnabled", 1)
-        Location.SetValue("EnergyEstimationDisabled", 0)
-        Location.SetValue("UserBatteryDischargeEstimator", 0)
+        Dim PowerKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True).CreateSubKey("Power")
+        PowerKey.SetValue("EnergyEstimationEnabled", 1)
+        PowerKey.SetValue("EnergyEstimationDisabled", 0)
+        PowerKey.SetValue("UserBatteryDischargeEstimator", 0)
         Balloon()
     End Sub
 

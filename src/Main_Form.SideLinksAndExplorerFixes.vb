@@ -371,7 +371,7 @@ Partial Public Class Main_Form
         End Try
     End Sub
 
-    Public Sub ResetFolderViewSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WerMgrorWerFault.Click
+    Public Sub WerMgrorWerFault_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WerMgrorWerFault.Click
         Process.Start("mdsched")
     End Sub
 

@@ -59,17 +59,17 @@ Partial Public Class Main_Form
             ' The batch starts one PowerShell that relaunches another elevated through -Verb
             ' RunAs, so the script runs with administrator rights after a consent prompt. Bypass
             ' lets the unsigned script file run under any execution policy.
-            Dim Line0 As String = "@ECHO OFF" + Environment.NewLine +
+            Dim BatchScript As String = "@ECHO OFF" + Environment.NewLine +
                          "PowerShell.exe -NoProfile -Command ""& {Start-Process PowerShell.exe -ArgumentList '-NoProfile -ExecutionPolicy Bypass -File """"" + Path.Combine(ScriptFolder, "script1.ps1") + """""' -Verb RunAs}"""
             ' The script registers each installed package's manifest again for the current user.
             ' $($_.InstallLocation) is a subexpression, so the folder path is expanded inside the
             ' quoted string.
-            Dim Line1 As String = "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}"
+            Dim PowerShellScript As String = "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register ""$($_.InstallLocation)\AppXManifest.xml""}"
             ' CreateDirectory does nothing when the folder already exists.
             My.Computer.FileSystem.CreateDirectory(ScriptFolder)
             ' Passing False for append overwrites any script left by an earlier click.
-            My.Computer.FileSystem.WriteAllText(Path.Combine(ScriptFolder, "script.bat"), Line0, False)
-            My.Computer.FileSystem.WriteAllText(Path.Combine(ScriptFolder, "script1.ps1"), Line1, False)
+            My.Computer.FileSystem.WriteAllText(Path.Combine(ScriptFolder, "script.bat"), BatchScript, False)
+            My.Computer.FileSystem.WriteAllText(Path.Combine(ScriptFolder, "script1.ps1"), PowerShellScript, False)
             ' Process.Start returns as soon as the batch starts, so no balloon is shown here and
             ' the app registration is still running when this handler ends.
             System.Diagnostics.Process.Start(Path.Combine(ScriptFolder, "script.bat"))
@@ -77,7 +77,7 @@ Partial Public Class Main_Form
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
-    Public Sub WEI1()
+    Public Sub DeleteAppRepositoryLogs()
         ' Only .log files directly in this folder are removed. GetFiles runs outside the Try, so a
         ' missing folder throws to the caller. A file that fails to delete shows a message, and
         ' the loop goes on with the next one.
