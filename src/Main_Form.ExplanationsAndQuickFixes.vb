@@ -67,20 +67,20 @@ Partial Public Class Main_Form
 
     Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
         Description.Show()
-        Description.DescriptionText.Text = "Office documents may give errors upon opening such as:" + space + "- Word experienced an error trying to open the file" + Environment.NewLine + "- This Excel file is corrupt and cannot be opened"
-        Description.CauseText.Text = "Runs the following command:" + space + "icacls ""%programfiles%\Microsoft Office 15"" /grant *S-1-15-2-1:(OI)(CI)RX"
+        Description.DescriptionText.Text = "Office documents may give errors upon opening such as:" + paragraphBreak + "- Word experienced an error trying to open the file" + Environment.NewLine + "- This Excel file is corrupt and cannot be opened"
+        Description.CauseText.Text = "Runs the following command:" + paragraphBreak + "icacls ""%programfiles%\Microsoft Office 15"" /grant *S-1-15-2-1:(OI)(CI)RX"
     End Sub
 
     Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
         Description.Show()
         Description.DescriptionText.Text = "If you face this error while creating system image, there could be some problem in Volume Shadow Copy service. This fix comes to rescue!"
-        Description.CauseText.Text = "1. Set the value ""Start"" to ""2"": HKLM\SYSTEM\CurrentControlSet\Services\VSS." + space + "2. Run the following CMD command: net start vss."
+        Description.CauseText.Text = "1. Set the value ""Start"" to ""2"": HKLM\SYSTEM\CurrentControlSet\Services\VSS." + paragraphBreak + "2. Run the following CMD command: net start vss."
     End Sub
 
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
         Description.Show()
         Description.DescriptionText.Text = "Windows Media Player may be suffering from DLL problems. Re-register them now!"
-        Description.CauseText.Text = "1. Run the following CMD command: regsvr32 /s jscript.dll." + space + "2. Run the following CMD command: regsvr32 /s vbscript.dll."
+        Description.CauseText.Text = "1. Run the following CMD command: regsvr32 /s jscript.dll." + paragraphBreak + "2. Run the following CMD command: regsvr32 /s vbscript.dll."
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -413,7 +413,7 @@ Partial Public Class Main_Form
     Private Sub Button52_Click(sender As Object, e As EventArgs) Handles Button52.Click
         Description.Show()
         Description.DescriptionText.Text = "Upgrade to Windows 11 may mess up with some Wi-fi related drivers and system files. This fix will fix Wi-fi problems with Windows 10."
-        Description.CauseText.Text = "Run the following CMD commands:" + space + "reg delete HKCR\CLSID\{988248f3-a1ad-49bf-9170-676cbbc36ba3} /va /f" + space + "netcfg -v -u dni_dne"
+        Description.CauseText.Text = "Run the following CMD commands:" + paragraphBreak + "reg delete HKCR\CLSID\{988248f3-a1ad-49bf-9170-676cbbc36ba3} /va /f" + paragraphBreak + "netcfg -v -u dni_dne"
     End Sub
 
     Private Sub Button53_Click(sender As Object, e As EventArgs) Handles Button53.Click
@@ -456,7 +456,7 @@ Partial Public Class Main_Form
     Private Sub Button46_Click(sender As Object, e As EventArgs) Handles Button46.Click
         Description.Show()
         Description.DescriptionText.Text = "Sometimes multiple OneDrive entries might become visible in the Navigation pane of File Explorer. This will fix this issue."
-        Description.CauseText.Text = "Fix 1: Runs the CMD command:" + space + "%localappdata%\Microsoft\OneDrive\onedrive.exe /reset" + space + "Fix 2: Sets the registry value ""System.IsPinnedToNameSpaceTree"" to 0" + space + "HKEY_CLASSES_ROOT\CLSID\{018D5C66-4533-4307-9B53-224DE2ED1FE6}"
+        Description.CauseText.Text = "Fix 1: Runs the CMD command:" + paragraphBreak + "%localappdata%\Microsoft\OneDrive\onedrive.exe /reset" + paragraphBreak + "Fix 2: Sets the registry value ""System.IsPinnedToNameSpaceTree"" to 0" + paragraphBreak + "HKEY_CLASSES_ROOT\CLSID\{018D5C66-4533-4307-9B53-224DE2ED1FE6}"
     End Sub
 
 #Region "Reset Group Policy settings to default"
@@ -652,7 +652,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub WindowsSandboxFailedToStart_Click(sender As Object, e As EventArgs) Handles WindowsSandboxFailedToStart.Click
-        If MsgBox("To fix this, there are 4 options:" + space + "- Make sure latest Windows Updates are installed" + Environment.NewLine + "- Virtualization is enabled in BIOS" + Environment.NewLine + "- Hyper-V is enabled" + Environment.NewLine + "- CPU supports SLAT" + space + "Out of these, only enabling Hyper-V is an automatic fix. Do you want to enable Hyper-V?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If MsgBox("To fix this, there are 4 options:" + paragraphBreak + "- Make sure latest Windows Updates are installed" + Environment.NewLine + "- Virtualization is enabled in BIOS" + Environment.NewLine + "- Hyper-V is enabled" + Environment.NewLine + "- CPU supports SLAT" + paragraphBreak + "Out of these, only enabling Hyper-V is an automatic fix. Do you want to enable Hyper-V?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ' With /k and Wait set to True, the form stays blocked until the user closes the
             ' console window.
             Shell("cmd.exe /k DISM /online /enable-feature /featurename:Microsoft-Hyper-V-All", AppWinStyle.NormalFocus, True)
@@ -677,7 +677,7 @@ Partial Public Class Main_Form
     Private Sub Button70_Click(sender As Object, e As EventArgs) Handles Button70.Click
         Description.Show()
         Description.DescriptionText.Text = "This is one of the most common Windows Update error 0x80070057."
-        Description.CauseText.Text = "1. Sets the registry value ""IsConvergedUpdateStackEnabled"" to 0:" + space + "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WindowsUpdate\UX" + space + "2. Sets the registry value ""UxOption"" to 0:" + space + "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WindowsUpdate\UX\Settings" + space + "3. Rename ""%SystemRoot%\SoftwareDistribution"" to ""SoftwareDistribution.bck"""
+        Description.CauseText.Text = "1. Sets the registry value ""IsConvergedUpdateStackEnabled"" to 0:" + paragraphBreak + "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WindowsUpdate\UX" + paragraphBreak + "2. Sets the registry value ""UxOption"" to 0:" + paragraphBreak + "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WindowsUpdate\UX\Settings" + paragraphBreak + "3. Rename ""%SystemRoot%\SoftwareDistribution"" to ""SoftwareDistribution.bck"""
     End Sub
 
     Private Sub TelnetIsNotRecognised_Click(sender As Object, e As EventArgs) Handles TelnetIsNotRecognised.Click
@@ -687,7 +687,7 @@ Partial Public Class Main_Form
     Private Sub Button73_Click(sender As Object, e As EventArgs) Handles Button73.Click
         Description.Show()
         Description.DescriptionText.Text = "Telnet (short for teletype network) is a protocol meant for internet or LAN communication. It is primarily used to control other computers easily."
-        Description.CauseText.Text = "Enables Telnet Client from Windows Features option and is equivalent to running the CMD command:" + space + "dism /online /Enable-Feature /FeatureName:TelnetClient"
+        Description.CauseText.Text = "Enables Telnet Client from Windows Features option and is equivalent to running the CMD command:" + paragraphBreak + "dism /online /Enable-Feature /FeatureName:TelnetClient"
     End Sub
 
     Private Sub WslRegisterDistributionFailed_Click(sender As Object, e As EventArgs) Handles WslRegisterDistributionFailed.Click
@@ -697,7 +697,7 @@ Partial Public Class Main_Form
     Private Sub Button75_Click(sender As Object, e As EventArgs) Handles Button75.Click
         Description.Show()
         Description.DescriptionText.Text = "WSL or Windows Subsystem for Linux for Windows 11 is an excellent tool for the developers. But sometimes on the command line’s startup, it throws an error code 0x8007019e or 0x8000000d."
-        Description.CauseText.Text = "Enables Windows Subsystem Linux from Windows Features option and is equivalent to running the CMD command:" + space + "dism /online /Enable-Feature /FeatureName:Microsoft-Windows-Subsystem-Linux"
+        Description.CauseText.Text = "Enables Windows Subsystem Linux from Windows Features option and is equivalent to running the CMD command:" + paragraphBreak + "dism /online /Enable-Feature /FeatureName:Microsoft-Windows-Subsystem-Linux"
     End Sub
 
     Private Sub ResetSoftwareDistribution_Click(sender As Object, e As EventArgs) Handles ResetSoftwareDistribution.Click

@@ -11,7 +11,7 @@ Partial Public Class Main_Form
     Private WithEvents CHI As ComputerHardwareInfo
 
     Dim eventHandler As FixWinFormEventHandler = New FixWinFormEventHandler()
-    Dim space As String = System.Environment.NewLine + System.Environment.NewLine
+    Dim paragraphBreak As String = System.Environment.NewLine + System.Environment.NewLine
     Private ReadOnly Locations As New Locations()
     Private ReadOnly batchFileProvider As BatchFileProvider = New BatchFileProvider()
     Private fileHandler As New FileHandler
@@ -393,9 +393,9 @@ Partial Public Class Main_Form
         Try
             ' A negative number after the comma selects an icon by resource ID rather than by
             ' index. The empty name writes the key's default value.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID", True).CreateSubKey("{645FF040-5081-101B-9F08-00AA002F954E}").CreateSubKey("DefaultIcon").SetValue("", "C:\Windows\System32\imageres.dll,-54", RegistryValueKind.[String])
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID", True).CreateSubKey("{645FF040-5081-101B-9F08-00AA002F954E}").CreateSubKey("DefaultIcon").SetValue("empty", "C:\Windows\System32\imageres.dll,-55", RegistryValueKind.[String])
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID", True).CreateSubKey("{645FF040-5081-101B-9F08-00AA002F954E}").CreateSubKey("DefaultIcon").SetValue("full", "C:\Windows\System32\imageres.dll,-54", RegistryValueKind.[String])
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID", True).CreateSubKey("{645FF040-5081-101B-9F08-00AA002F954E}").CreateSubKey("DefaultIcon").SetValue("", "C:\Windows\System32\imageres.dll,-54", RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID", True).CreateSubKey("{645FF040-5081-101B-9F08-00AA002F954E}").CreateSubKey("DefaultIcon").SetValue("empty", "C:\Windows\System32\imageres.dll,-55", RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\CLSID", True).CreateSubKey("{645FF040-5081-101B-9F08-00AA002F954E}").CreateSubKey("DefaultIcon").SetValue("full", "C:\Windows\System32\imageres.dll,-54", RegistryValueKind.String)
             Balloon()
         Catch ex As Exception
             MsgBox(ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace + Environment.NewLine + Environment.NewLine + "Please report this to Northwind Support!", MsgBoxStyle.Critical)
@@ -405,7 +405,7 @@ Partial Public Class Main_Form
     Public Sub ExplorerDoesNTStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExplorerDoesNTStart.Click
         On Error Resume Next
         ' Under Resume Next, Balloon runs even when this LocalMachine write fails.
-        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon", True).SetValue("Shell", "explorer.exe", RegistryValueKind.[String])
+        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon", True).SetValue("Shell", "explorer.exe", RegistryValueKind.String)
         Balloon()
     End Sub
 
@@ -413,7 +413,7 @@ Partial Public Class Main_Form
 
         On Error Resume Next
         ' Writes a DWORD 0, creating the value or overwriting it.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("IconsOnly", 0, RegistryValueKind.[DWord])
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("IconsOnly", 0, RegistryValueKind.DWord)
         Balloon()
     End Sub
 
