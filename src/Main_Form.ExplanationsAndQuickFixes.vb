@@ -339,8 +339,8 @@ Partial Public Class Main_Form
 
     Private Sub LinkLabel10_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
 
-        Dim getcurrentSpeed As WmiQuery = New WmiQuery()
-        processor_Currentclockspeed.Text = (getcurrentSpeed.GetWmiValue("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz"
+        Dim wmi As New WmiQuery()
+        processor_Currentclockspeed.Text = (wmi.GetWmiValue("Win32_Processor", "CurrentClockSpeed") / 1000) & " " & "GHz"
         memory_availableRAM.Text = Math.Round((My.Computer.Info.AvailablePhysicalMemory / 1048576), 0) & " " & "MB"
 
     End Sub

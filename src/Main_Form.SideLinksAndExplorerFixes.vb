@@ -160,9 +160,9 @@ Partial Public Class Main_Form
         ' Sorts by horizontal, then vertical resolution, then colour count, and takes the last
         ' entry as the largest. For example, 1920x1200 beats 1920x1080, which beats 1680x1050.
         ' With no rows the result is Nothing.
-        Dim btResult = result.OrderBy(Function(vidSetting) vidSetting("HorizontalResolution")).ThenBy(Function(vidSetting) vidSetting("VerticalResolution")).ThenBy(Function(vidSetting) vidSetting("NumberOfColors")).LastOrDefault()
-        MsgBox(btResult?.ToString())
-        Return btResult
+        Dim largest = result.OrderBy(Function(vidSetting) vidSetting("HorizontalResolution")).ThenBy(Function(vidSetting) vidSetting("VerticalResolution")).ThenBy(Function(vidSetting) vidSetting("NumberOfColors")).LastOrDefault()
+        MsgBox(largest?.ToString())
+        Return largest
     End Function
 
     Public Sub Main_Form_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
@@ -342,7 +342,7 @@ Partial Public Class Main_Form
         TabControlFixWin.TabPages.Add(About)
     End Sub
 
-    Public Sub SELREFEN_Logo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SELREFEN.Click
+    Public Sub SELREFEN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SELREFEN.Click
         Process.Start("Http://www.fixhelp.example")
     End Sub
 
