@@ -354,26 +354,11 @@ Partial Public Class Main_Form
         Exit Sub
     End Sub
     ''' <summary>
-    ''' Runs a WMI query over every instance of the class named by wmiClass. It returns the first
-    ''' non-empty value of the property named by propertyName; a property with no value counts as
-    ''' empty. For classes with several instances, such as Win32_PhysicalMemory, only that one
-    ''' instance is read. If there are no instances, or a ManagementException is shown to the
-    ''' user, the result is an empty string.
+    ''' The form's own figures come from the same look-up as ComputerHardwareInfo's: see
+    ''' WmiQuery.GetWmiValue.
     ''' </summary>
     Function GetWmiValue(wmiClass As String, propertyName As String) As String
-        Dim r As String = String.Empty
-
-        Try
-            Dim oMs As New ManagementObjectSearcher("SELECT * FROM " & wmiClass)
-            For Each oObject As ManagementObject In oMs.Get()
-                r = Convert.ToString(oObject.GetPropertyValue(propertyName))
-                If Not String.IsNullOrEmpty(r) Then Exit For
-            Next
-        Catch ex As ManagementException
-            MessageBox.Show(ex.Message)
-        End Try
-
-        Return r
+        Return New WmiQuery().GetWmiValue(wmiClass, propertyName)
     End Function
     ''' <summary>
     ''' Sets the control's text on the thread that created the form, as the worker thread may not
